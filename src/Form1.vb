@@ -145,7 +145,8 @@ Public Class Form1
         Dim i, j, k, RowMax, ColMax As Integer
         Dim vystup As String
         On Error Resume Next
-        RowMax = DataGridView2.Rows.Count - 1
+        ' Count - 2 is the last minimum, just above the empty new row.
+        RowMax = DataGridView2.Rows.Count - 2
         ColMax = DataGridView2.Columns.Count - 1
         vystup = ""
         Me.Cursor = Cursors.WaitCursor
@@ -439,8 +440,9 @@ Public Class Form1
             End With
 
             ' The ascending sort turns the grid row index into the rank used by the chart, the
-            ' sliders and both regressions.
-            DataGridView2.Sort(DataGridView2.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            ' sliders and both regressions. It compares the minimums themselves, with the empty new
+            ' row kept last: Mono's column sort takes values less than 1 apart for equal.
+            DataGridView2.Sort(Comparer(Of DataGridViewRow).Create(Function(a, b) If(a.IsNewRow Or b.IsNewRow, a.IsNewRow.CompareTo(b.IsNewRow), Decimal.Compare(a.Cells(0).Value, b.Cells(0).Value))))
 
             Chart1.Series(0).Points.Clear()
             Chart1.Series(1).Points.Clear()
@@ -593,7 +595,9 @@ Public Class Form1
         RowStart = PropertyGridEx1.Item(6).Value - 1
         RowEnd = PropertyGridEx1.Item(7).Value - 1
         Sirka = RowEnd - RowStart
-        ReDim cas(Sirka - 1)
+        ' cas holds ranks RowStart to RowEnd at indexes 1 to Sirka + 1, the x = 1..n that
+        ' LinearRegression fits and the Lin_Reg column below uses.
+        ReDim cas(Sirka + 1)
         ' hodnota must reach index 4 to hold LinearRegression's results, so Sirka (Row End minus
         ' Row Start) must be at least 5.
         ReDim hodnota(Sirka - 1)
@@ -601,8 +605,8 @@ Public Class Form1
 
         With DataGridView2
             For j = RowStart To RowEnd
-                cas(i) = .Rows(j).Cells(0).Value
                 i = i + 1
+                cas(i) = .Rows(j).Cells(0).Value
             Next j
             LinearRegression(cas, hodnota)
 

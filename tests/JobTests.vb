@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Kille_3._1
 
 ' One short test a job of ../shared/JOBS.md, through Form1 as the program joins it.

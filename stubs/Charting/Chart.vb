@@ -51,7 +51,8 @@ Public Class Chart
         g.Clear(Color.White)
         Dim logarithmic = ChartAreas.Count > 0 AndAlso ChartAreas(0).AxisY.IsLogarithmic
         Dim scaleY = Function(y As Double) If(logarithmic, Math.Log10(y), y)
-        Dim shown = (From s In Series From p In s.Points Where Not logarithmic OrElse p.Y > 0 Select p).ToList()
+        Dim drawable = Function(p As PointF) Not logarithmic OrElse p.Y > 0
+        Dim shown = (From s In Series From p In s.Points Where drawable(p) Select p).ToList()
         If shown.Count = 0 Then Return
         Dim minX = shown.Min(Function(p) p.X), maxX = shown.Max(Function(p) p.X)
         Dim minY = shown.Min(Function(p) scaleY(p.Y)), maxY = shown.Max(Function(p) scaleY(p.Y))
@@ -60,13 +61,17 @@ Public Class Chart
             CSng(margin + (p.X - minX) / Math.Max(maxX - minX, 1) * (Width - 2 * margin)),
             CSng(Height - margin - (scaleY(p.Y) - minY) / Math.Max(maxY - minY, 0.000001) * (Height - 2 * margin)))
         For Each s In Series
-            Dim marks = (From p In s.Points Where Not logarithmic OrElse p.Y > 0 Select place(p)).ToArray()
+            Dim marks = (From p In s.Points Where drawable(p) Select place(p)).ToArray()
             If s.ChartType = SeriesChartType.Point Then
-                For Each m In marks
-                    g.FillRectangle(New SolidBrush(s.Color), m.X - 2, m.Y - 2, 4, 4)
-                Next
+                Using brush As New SolidBrush(s.Color)
+                    For Each m In marks
+                        g.FillRectangle(brush, m.X - 2, m.Y - 2, 4, 4)
+                    Next
+                End Using
             ElseIf marks.Length > 1 Then
-                g.DrawLines(New Pen(s.Color, Math.Max(s.BorderWidth, 1)), marks)
+                Using pen As New Pen(s.Color, Math.Max(s.BorderWidth, 1))
+                    g.DrawLines(pen, marks)
+                End Using
             End If
         Next
     End Sub

@@ -448,6 +448,7 @@ Public Class Form1
             Chart1.Series(1).Points.Clear()
             Chart1.Series(2).Points.Clear()
             Chart1.Series(3).Points.Clear()
+            Chart1.Visible = True
 
             With DataGridView2
                 For i = 0 To .Rows.Count - 2

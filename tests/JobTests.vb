@@ -55,6 +55,12 @@ Public Class JobTests
                    Assert.All(Ui.Grid(f).Item, Sub(i) Assert.Equal("", i.Value))
                    Assert.Equal({0, 0, 0}, f.Chart1.Series.Take(3).Select(Function(s) s.Points.Count))
                    Assert.Equal("Kille 3.1", f.Text)
+                   f.ResultGraphToolStripMenuItem.PerformClick()
+                   Assert.False(f.Chart1.Visible)
+                   Ui.Open(f, data)
+                   f.ResultGraphToolStripMenuItem.PerformClick()
+                   f.SelectMinMonthlyValuesToolStripMenuItem.PerformClick()
+                   Assert.True(f.Chart1.Visible)
                End Sub)
     End Sub
 

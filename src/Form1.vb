@@ -164,9 +164,9 @@ Public Class Form1
                 vystup = vystup & DataGridView2.Columns(j).HeaderText & vbTab
             Next j
 
-            ' AppendText adds to an existing file instead of replacing it. Whatever extension is
-            ' chosen, the content is tab-separated text with values rounded to 4 places.
-            Writer = System.IO.File.AppendText(SaveFD.FileName)
+            ' CreateText replaces an existing file, whose overwrite the dialog has confirmed. Whatever
+            ' extension is chosen, the content is tab-separated text with values rounded to 4 places.
+            Writer = System.IO.File.CreateText(SaveFD.FileName)
             Writer.WriteLine(vystup)
             vystup = ""
 
@@ -677,7 +677,9 @@ Public Class Form1
         RowStart = PropertyGridEx1.Item(6).Value - 1
         RowEnd = PropertyGridEx1.Item(7).Value - 1
         Sirka = RowEnd - RowStart
-        ReDim minX(Sirka - 1)
+        ' minX holds ranks RowStart to RowEnd at indexes 1 to Sirka + 1, the x = 1..n that
+        ' LinearRegression2 fits.
+        ReDim minX(Sirka + 1)
         ' hodnota must reach index 2 to hold LinearRegression2's results, so Sirka must be at
         ' least 3.
         ReDim hodnota(Sirka - 1)
@@ -687,8 +689,8 @@ Public Class Form1
             For j = RowStart To RowEnd
             ' A zero minimum gives -Infinity and a negative one gives NaN, and either value
             ' carries through the whole fit.
-            minX(i) = Math.Log10(.Rows(j).Cells(0).Value)
             i = i + 1
+            minX(i) = Math.Log10(.Rows(j).Cells(0).Value)
             Next j
             LinearRegression2(minX, hodnota)
 
@@ -699,9 +701,9 @@ Public Class Form1
 
             Chart1.Series(2).Points.Clear()
 
-            i = 0
+            i = 1
             For j = RowStart To .Rows.Count - 2
-                ' i is 0 at row RowStart, so the curve equals A there and shrinks or grows by a
+                ' i is 1 at row RowStart, its x in the fit, and the curve shrinks or grows by a
                 ' factor of R per rank.
                 HornyInt = A * R ^ i
                 If HornyInt > 0 Then

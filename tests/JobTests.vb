@@ -65,7 +65,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Sub SaveResult_AddsTheTableToTheChosenFileRoundedToFourPlaces()
+    Sub SaveResult_WritesTheTableOverTheChosenFileRoundedToFourPlaces()
         Dim data = Ui.DataFile(10, Function(k) 1 + ((k * 7) Mod 120) / 3)
         Dim saved = Ui.TempFile(".txt")
         File.WriteAllText(saved, "kept" & vbCrLf)
@@ -78,10 +78,10 @@ Public Class JobTests
                    f.ToolStripButton5.PerformClick()
                End Sub)
         Dim lines = File.ReadAllLines(saved)
-        Assert.Equal({"kept", "Min_Month" & vbTab & "Lin_Reg" & vbTab & "Exp_Reg" & vbTab}, lines.Take(2))
-        Assert.Equal(120, lines.Length - 2)
-        Assert.Equal({"1", "1", "1", ""}, lines(2).Split(vbTab))
-        Assert.Equal({"1.3333", "1.3333", "1.3333", ""}, lines(3).Split(vbTab))
+        Assert.Equal("Min_Month" & vbTab & "Lin_Reg" & vbTab & "Exp_Reg" & vbTab, lines(0))
+        Assert.Equal(120, lines.Length - 1)
+        Assert.Equal({"1", "1", "1", ""}, lines(1).Split(vbTab))
+        Assert.Equal({"1.3333", "1.3333", "1.3333", ""}, lines(2).Split(vbTab))
     End Sub
 
     <Fact>
@@ -171,6 +171,16 @@ Public Class JobTests
                    Assert.All(Enumerable.Range(83, 37), Sub(i) Assert.Equal(observed(i), modelled(i), 6))
                    Assert.Equal(Math.Round(observed.Average(), 4), CDec(Ui.Grid(f).Item(15).Value))
                    Assert.Equal({111, 38}, {f.Chart1.Series(2).Points.Count, f.Chart1.Series(3).Points.Count})
+               End Sub)
+        ' Minimums 2, 4, ..., 240: the fit takes log10 of ranks 10 to 83 at x = 1..74.
+        data = Ui.LinearData()
+        Ui.Run(Sub(f)
+                   Ui.Open(f, data)
+                   f.SelectMinMonthlyValuesToolStripMenuItem.PerformClick()
+                   f.ExponentialRegressionToolStripMenuItem.PerformClick()
+                   Dim y = Enumerable.Range(10, 74).Select(Function(rank) Math.Log10(2 * rank)).ToArray()
+                   Dim slope = Enumerable.Range(0, 74).Sum(Function(k) (k - 36.5) * (y(k) - y.Average())) / Enumerable.Range(0, 74).Sum(Function(k) (k - 36.5) ^ 2)
+                   Assert.Equal(10 ^ (y.Average() + slope * (101 - 37.5)), CDbl(Ui.Column(f, 2)(109)), 4)
                End Sub)
     End Sub
 

@@ -52,7 +52,7 @@ Public Class Form1
             PropertyGridEx1.Item(1).Value = OpenFileDialog1.FileName
 
             ComboBox1.Items.Clear()
-            ComboBox1.Items.Clear()
+            ComboBox2.Items.Clear()
 
             prvaPoloka = CDate(DataGridView1.Rows.Item(0).Cells.Item(0).Value)
             ComboBox1.Items.Add(prvaPoloka.Year)
@@ -143,12 +143,13 @@ Public Class Form1
     Private Sub SaveResultToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveResultToolStripMenuItem.Click
         On Error Resume Next
         Dim i, j, k, RowMax, ColMax As Integer
-        Dim vystup As String
+        Dim vystup, nadpis As String
         On Error Resume Next
         ' Count - 2 is the last minimum, just above the empty new row.
         RowMax = DataGridView2.Rows.Count - 2
         ColMax = DataGridView2.Columns.Count - 1
         vystup = ""
+        nadpis = Me.Text
         Me.Cursor = Cursors.WaitCursor
         Dim SaveFD As New SaveFileDialog
         Dim Writer As System.IO.StreamWriter
@@ -181,7 +182,8 @@ Public Class Form1
             Writer.Flush()
             Writer.Close()
         End If
-        Me.Text = "Kille 3.1 - " & System.IO.Path.GetFileNameWithoutExtension(SaveFD.FileName())
+        ' The title goes back to the one before the save, which names the data file.
+        Me.Text = nadpis
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -543,7 +545,7 @@ Public Class Form1
     Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar2.Scroll
         On Error Resume Next
         ' Applies the same handling to Row End: it goes back to one below the last accepted value
-        ' in item 7.
+        ' in item 7, but stays above Row Start.
         If TrackBar2.Value > TrackBar1.Value Then
             PropertyGridEx1.Item(7).Value = TrackBar2.Value
             PropertyGridEx1.Refresh()
@@ -553,7 +555,7 @@ Public Class Form1
             End If
         Else
             MsgBox("The end row can not be lower than start row.", MsgBoxStyle.Critical)
-            TrackBar2.Value = PropertyGridEx1.Item(7).Value - 1
+            TrackBar2.Value = Math.Max(PropertyGridEx1.Item(7).Value - 1, TrackBar1.Value + 1)
             PropertyGridEx1.Item(7).Value = TrackBar2.Value
             PropertyGridEx1.Refresh()
             If ToolStripButton12.Checked = True Then
@@ -885,9 +887,11 @@ Public Class Form1
 
         'Test of Rows Parameters in Property Grid
         If e.ChangedItem.Label = "Row Start" Then
-            ' Exit Sub leaves the rejected value in the grid and skips the order check at the end.
+            ' A rejected value goes back to the slider's, the last accepted one; Exit Sub skips the
+            ' order check at the end.
             If e.ChangedItem.Value <= 0 Then
                 MsgBox("Minimal value of Row Start parameter in property grid is 1.", MsgBoxStyle.Exclamation)
+                PropertyGridEx1.Item(6).Value = TrackBar1.Value
                 Exit Sub
             Else
                 ' A value above the slider's Maximum makes this assignment fail. On Error Resume
@@ -909,6 +913,7 @@ Public Class Form1
             If DataGridView2.Rows.Count > 3 Then
                 If e.ChangedItem.Value > (DataGridView2.Rows.Count - 2) Then
                     MsgBox("Maximal value of Row End parameter in property grid can not be higher than " & CType(DataGridView2.Rows.Count - 2, String), MsgBoxStyle.Exclamation)
+                    PropertyGridEx1.Item(7).Value = TrackBar2.Value
                     Exit Sub
                 Else
                     TrackBar2.Value = PropertyGridEx1.Item(7).Value

@@ -601,9 +601,8 @@ Public Class Form1
         ' cas holds ranks RowStart to RowEnd at indexes 1 to Sirka + 1, the x = 1..n that
         ' LinearRegression fits and the Lin_Reg column below uses.
         ReDim cas(Sirka + 1)
-        ' hodnota must reach index 4 to hold LinearRegression's results, so Sirka (Row End minus
-        ' Row Start) must be at least 5.
-        ReDim hodnota(Sirka - 1)
+        ' hodnota reaches index 4 to hold LinearRegression's results, however narrow the range.
+        ReDim hodnota(4)
 
 
         With DataGridView2
@@ -682,9 +681,8 @@ Public Class Form1
         ' minX holds ranks RowStart to RowEnd at indexes 1 to Sirka + 1, the x = 1..n that
         ' LinearRegression2 fits.
         ReDim minX(Sirka + 1)
-        ' hodnota must reach index 2 to hold LinearRegression2's results, so Sirka must be at
-        ' least 3.
-        ReDim hodnota(Sirka - 1)
+        ' hodnota reaches index 2 to hold LinearRegression2's results, however narrow the range.
+        ReDim hodnota(2)
 
         With DataGridView2
 

@@ -156,6 +156,9 @@ Public Class JobTests
                    Assert.Equal(Ui.Column(f, 0), Ui.Column(f, 1))
                    Assert.Equal({2.0, 18, 1, 121}, {items(8).Value, items(9).Value, items(11).Value, items(15).Value}.Select(Function(v) CDbl(v)))
                    Assert.Equal(74, f.Chart1.Series(1).Points.Count)
+                   Ui.Slide(f.TrackBar1, 82)
+                   f.ToolStripButton8.PerformClick()
+                   Assert.Equal(162.0, CDbl(items(9).Value))
                End Sub)
     End Sub
 
@@ -171,6 +174,9 @@ Public Class JobTests
                    Assert.All(Enumerable.Range(83, 37), Sub(i) Assert.Equal(observed(i), modelled(i), 6))
                    Assert.Equal(Math.Round(observed.Average(), 4), CDec(Ui.Grid(f).Item(15).Value))
                    Assert.Equal({111, 38}, {f.Chart1.Series(2).Points.Count, f.Chart1.Series(3).Points.Count})
+                   Ui.Slide(f.TrackBar1, 82)
+                   f.ToolStripButton10.PerformClick()
+                   Assert.Equal(39, f.Chart1.Series(2).Points.Count)
                End Sub)
         ' Minimums 2, 4, ..., 240: the fit takes log10 of ranks 10 to 83 at x = 1..74.
         data = Ui.LinearData()

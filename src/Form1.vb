@@ -24,7 +24,7 @@ Public Class Form1
         Else
             Me.Text = "Kille 3.1 - Openning..."
             Me.Cursor = Cursors.WaitCursor
-            Dim Reader As New System.IO.StreamReader(OpenFileDialog1.FileName.ToString)
+            Dim Reader As New System.IO.StreamReader(OpenFileDialog1.FileName)
             Dim riadok As String = ""
             Dim polia() As String
             Dim i As Integer
@@ -41,8 +41,8 @@ Public Class Form1
                 ' Rows.Add places the new row above the empty new row kept at the end, so the
                 ' added row sits at Count - 2. A line without a tab leaves the Value cell empty,
                 ' and On Error Resume Next continues with the next line.
-                DataGridView1.Rows.Item(DataGridView1.Rows.Count - 2).Cells(0).Value = polia(0).ToString
-                DataGridView1.Rows.Item(DataGridView1.Rows.Count - 2).Cells(1).Value = polia(1).ToString
+                DataGridView1.Rows.Item(DataGridView1.Rows.Count - 2).Cells(0).Value = polia(0)
+                DataGridView1.Rows.Item(DataGridView1.Rows.Count - 2).Cells(1).Value = polia(1)
                 riadok = Reader.ReadLine
             Loop
             Reader.Close()
@@ -92,7 +92,7 @@ Public Class Form1
 
             ' Clears result items 8 to 15 left over from any earlier file.
             For i = 8 To 15
-                PropertyGridEx1.Item(i).Value = CType(0, Integer)
+                PropertyGridEx1.Item(i).Value = 0
             Next i
 
 
@@ -108,7 +108,7 @@ Public Class Form1
         result = MsgBox("Can you really clear all data from aplication?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question)
         If result = vbYes Then
             Me.Cursor = Cursors.WaitCursor
-            Me.Text = My.Application.Info.Title.ToString
+            Me.Text = My.Application.Info.Title
             DataGridView1.Rows.Clear()
             DataGridView2.Columns.Clear()
             DataGridView3.Rows.Clear()
@@ -160,7 +160,7 @@ Public Class Form1
         SaveFD.ShowDialog()
 
         If SaveFD.FileName <> "" Then
-            Me.Text = My.Application.Info.Title.ToString & " " & "Saving Results..."
+            Me.Text = My.Application.Info.Title & " " & "Saving Results..."
             For j = 0 To ColMax
                 vystup = vystup & DataGridView2.Columns(j).HeaderText & vbTab
             Next j
@@ -174,7 +174,7 @@ Public Class Form1
             'Fill cells
             For i = 0 To RowMax
                 For j = 0 To ColMax
-                    vystup = vystup & (Math.Round(DataGridView2.Rows(i).Cells(j).Value, 4)) & vbTab
+                    vystup = vystup & Math.Round(DataGridView2.Rows(i).Cells(j).Value, 4) & vbTab
                 Next j
                 Writer.WriteLine(vystup)
                 vystup = ""
@@ -253,7 +253,7 @@ Public Class Form1
         On Error Resume Next
         Dim FileUM As String
         Me.Cursor = Cursors.WaitCursor
-        FileUM = My.Application.Info.DirectoryPath.ToString & "/" & "Kille 3.1 - User's Manual.pdf"
+        FileUM = My.Application.Info.DirectoryPath & "/" & "Kille 3.1 - User's Manual.pdf"
         If System.IO.File.Exists(FileUM) Then
             ' Opens the manual with whatever program Windows associates with .pdf.
             Process.Start(FileUM)
@@ -281,16 +281,16 @@ Public Class Form1
             .Item.Add("End File Path", CType(Nothing, Date), True, "1. Input File Properties", "End Year of Input File Path", True)
             .Item.Add("Analysis Start", CType(Nothing, Date), False, "2. Time Period Selection", "Start Year of Goundwater Outflow Calculation", True)
             .Item.Add("Analysis End", CType(Nothing, Date), False, "2. Time Period Selection", "End Year of Goundwater Outflow Calculation", True)
-            .Item.Add("Row Start", CType(CInt(Nothing), Integer), False, "3. Linear Regression", "Start Year of Linear Regression", True)
-            .Item.Add("Row End", CType(CInt(Nothing), Integer), False, "3. Linear Regression", "End Year of Linear Regression", True)
-            .Item.Add("Slope", CType(CInt(Nothing), Decimal), False, "3. Linear Regression", "Slope of Linear Regression", True)
-            .Item.Add("Intercept", CType(CInt(Nothing), Decimal), False, "3. Linear Regression", "Intercept of Linear Regression", True)
-            .Item.Add("Forecast", CType(CInt(Nothing), Decimal), False, "3. Linear Regression", "Forecast of Linear Regression", False)
-            .Item.Add("R-Squared", CType(CInt(Nothing), Decimal), False, "3. Linear Regression", "R_Squared of Linear Regression", True)
-            .Item.Add("Intercept", CType(CInt(Nothing), Decimal), False, "4. Exponential Regression", "Exponential of Linear Regression", False)
-            .Item.Add("Slope", CType(CInt(Nothing), Decimal), False, "4. Exponential Regression", "Slope of Exponential Regression", False)
-            .Item.Add("R-Squared", CType(CInt(Nothing), Decimal), False, "4. Exponential Regression", "R_Squared of Exponential Regression", False)
-            .Item.Add("GW Outflow", CType(CInt(Nothing), Decimal), False, "5. Result Value", "Average Groundwater Outflow for Selected Period", True)
+            .Item.Add("Row Start", CType(Nothing, Integer), False, "3. Linear Regression", "Start Year of Linear Regression", True)
+            .Item.Add("Row End", CType(Nothing, Integer), False, "3. Linear Regression", "End Year of Linear Regression", True)
+            .Item.Add("Slope", CType(Nothing, Decimal), False, "3. Linear Regression", "Slope of Linear Regression", True)
+            .Item.Add("Intercept", CType(Nothing, Decimal), False, "3. Linear Regression", "Intercept of Linear Regression", True)
+            .Item.Add("Forecast", CType(Nothing, Decimal), False, "3. Linear Regression", "Forecast of Linear Regression", False)
+            .Item.Add("R-Squared", CType(Nothing, Decimal), False, "3. Linear Regression", "R_Squared of Linear Regression", True)
+            .Item.Add("Intercept", CType(Nothing, Decimal), False, "4. Exponential Regression", "Exponential of Linear Regression", False)
+            .Item.Add("Slope", CType(Nothing, Decimal), False, "4. Exponential Regression", "Slope of Exponential Regression", False)
+            .Item.Add("R-Squared", CType(Nothing, Decimal), False, "4. Exponential Regression", "R_Squared of Exponential Regression", False)
+            .Item.Add("GW Outflow", CType(Nothing, Decimal), False, "5. Result Value", "Average Groundwater Outflow for Selected Period", True)
         End With
 
         Chart1.Series(0).Points.Clear()
@@ -416,7 +416,7 @@ Public Class Form1
             With DataGridView1
                 For i = 0 To .Rows.Count - 2
                     DatumMieste = CDate(.Rows(i).Cells(0).Value)
-                    If CDate(DatumMieste) < CDate(DateAnalyzy1) Or CDate(DatumMieste) > CDate(DateAnalyzy2) Then
+                    If DatumMieste < DateAnalyzy1 Or DatumMieste > DateAnalyzy2 Then
                     Else
                         If MinMesiac = DatumMieste.Month Then
                             If MinHodnota > .Rows(i).Cells(1).Value Then
@@ -456,7 +456,7 @@ Public Class Form1
                 For i = 0 To .Rows.Count - 2
                     Hodnota = .Rows(i).Cells(0).Value
                     ' Only positive minimums are charted.
-                    If Hodnota * 1 > 0 Then Chart1.Series(0).Points.AddXY(i + 1, Hodnota)
+                    If Hodnota > 0 Then Chart1.Series(0).Points.AddXY(i + 1, Hodnota)
                 Next i
 
                 ComboBox3.Items.Clear()
@@ -721,7 +721,7 @@ Public Class Form1
                 ' hold observed values, rows 3-4 hold modelled ones, and the outflow below is
                 ' their mean over 5.
                 For j = 0 To RowEnd
-                    .Rows(j).Cells(2).Value = (.Rows(j).Cells(0).Value)
+                    .Rows(j).Cells(2).Value = .Rows(j).Cells(0).Value
                 Next j
 
                 ' Sirka now counts the data rows, excluding the empty new row, and serves as the
@@ -814,14 +814,14 @@ Public Class Form1
         SF_Dialog.Title = "Save Graph"
         SF_Dialog.FileName = ""
         SF_Dialog.ShowDialog()
-        savefiletype = System.IO.Path.GetExtension(SF_Dialog.FileName.ToString)
+        savefiletype = System.IO.Path.GetExtension(SF_Dialog.FileName)
 
         If SF_Dialog.FileName = "" Then
         Else
             Me.Cursor = Cursors.WaitCursor
             ' The extension is matched exactly and case-sensitively. A name ending in .jpg or .PNG
             ' matches no case, and nothing is saved.
-            Select Case savefiletype.ToString
+            Select Case savefiletype
                 Case ".bmp"
                     Chart1.SaveImage(SF_Dialog.FileName, ChartImageFormat.Bmp)
                 Case ".emf"
@@ -910,7 +910,7 @@ Public Class Form1
             ' kept.
             If DataGridView2.Rows.Count > 3 Then
                 If e.ChangedItem.Value > (DataGridView2.Rows.Count - 2) Then
-                    MsgBox("Maximal value of Row End parameter in property grid can not be higher than " & CType(DataGridView2.Rows.Count - 2, String), MsgBoxStyle.Exclamation)
+                    MsgBox("Maximal value of Row End parameter in property grid can not be higher than " & (DataGridView2.Rows.Count - 2), MsgBoxStyle.Exclamation)
                     PropertyGridEx1.Item(7).Value = TrackBar2.Value
                     Exit Sub
                 Else

@@ -113,7 +113,6 @@ Public Class Form1
             DataGridView2.Columns.Clear()
             DataGridView3.Rows.Clear()
             Chart1.Visible = False
-            Me.Text = "Kille 3.1"
             For i = 0 To 15
                 PropertyGridEx1.Item(i).Value = ""
             Next i
@@ -142,9 +141,8 @@ Public Class Form1
 
     Private Sub SaveResultToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveResultToolStripMenuItem.Click
         On Error Resume Next
-        Dim i, j, k, RowMax, ColMax As Integer
+        Dim i, j, RowMax, ColMax As Integer
         Dim vystup, nadpis As String
-        On Error Resume Next
         ' Count - 2 is the last minimum, just above the empty new row.
         RowMax = DataGridView2.Rows.Count - 2
         ColMax = DataGridView2.Columns.Count - 1
@@ -308,42 +306,35 @@ Public Class Form1
     End Sub
 
     'Linear Regression 
-    Function LinearRegression(ByRef Values() As Double, ByRef ResultsCopyTo() As Double)
+    Sub LinearRegression(ByRef Values() As Double, ByRef ResultsCopyTo() As Double)
         ' Fits y = Slope·x + Intercept with x = 1..n as the rank. Element 0 is never read; only
         ' indexes 1 to UBound(Values) enter the fit. With Values(1..3) = 2, 4, 6 the sums are x =
         ' 6, y = 12, xy = 28, x² = 14 and y² = 56. That gives CovXY = 4, VarX = 2, VarY = 8, slope
         ' 2, intercept 0, forecast 8 and R² = 1.
-        Dim n, i, Pocet As Integer
+        Dim n, i As Integer
         Dim tempX, VarX, tempY, tempXY, tempYY As Double
         Dim CovXY, VarY, Slope, Intercept, Predpoved, R_square As Double
-        Dim MyNew() As Double
 
         Me.Cursor = Cursors.WaitCursor
         n = UBound(Values)
-        ReDim MyNew(n)
-        For i = 1 To n
-            MyNew(i) = Values(i)
-        Next i
-
         For i = 1 To n
             tempX = tempX + i
-            tempY = tempY + MyNew(i)
+            tempY = tempY + Values(i)
             VarX = VarX + i * i
-            tempYY = tempYY + MyNew(i) * MyNew(i)
-            tempXY = tempXY + MyNew(i) * i
+            tempYY = tempYY + Values(i) * Values(i)
+            tempXY = tempXY + Values(i) * i
         Next i
 
-        Pocet = n
-        CovXY = tempXY - tempX * tempY / Pocet
-        VarX = VarX - tempX * tempX / Pocet
-        VarY = tempYY - tempY * tempY / Pocet
+        CovXY = tempXY - tempX * tempY / n
+        VarX = VarX - tempX * tempX / n
+        VarY = tempYY - tempY * tempY / n
 
         ' With fewer than two points VarX is zero, and the Double division yields NaN or infinity
         ' instead of raising an error.
         Slope = CovXY / VarX
-        Intercept = (tempY - Slope * tempX) / Pocet
+        Intercept = (tempY - Slope * tempX) / n
         ' The forecast is the line evaluated at x = n + 1, one rank past the last fitted point.
-        Predpoved = (Pocet + 1) * Slope + Intercept
+        Predpoved = (n + 1) * Slope + Intercept
         R_square = CovXY * CovXY / (VarX * VarY)
 
         ' ResultsCopyTo must have an upper bound of at least 4.
@@ -352,7 +343,7 @@ Public Class Form1
         ResultsCopyTo(3) = Predpoved
         ResultsCopyTo(4) = R_square
         Me.Cursor = Cursors.Default
-    End Function
+    End Sub
 
     'My Own Natural Logarithm
     Public Function Ln(ByVal n As Double) As Double
@@ -397,17 +388,12 @@ Public Class Form1
             MsgBox("The minimal (not maximal) lenght of selected period is 10 years! Change one of Analysis Start of Analysis End parameter in property grid. (See left part of this application ;-) )", MsgBoxStyle.Critical)
         Else
             Me.Cursor = Cursors.WaitCursor
-            Me.Cursor = Cursors.WaitCursor
             StupenRoboty = 1
 
             DataGridView2.Columns.Clear()
             DataGridView2.Columns.Add("Min_Month", "Min_Month")
             DataGridView2.Columns.Add("Lin_Reg", "Lin_Reg")
             DataGridView2.Columns.Add("Exp_Reg", "Exp_Reg")
-
-            Dim DateAnalyzy1, DateAnalyzy2 As Date
-            DateAnalyzy1 = CDate(PropertyGridEx1.Item(4).Value)
-            DateAnalyzy2 = CDate(PropertyGridEx1.Item(5).Value)
 
             ' Sentinel values meaning that no month has started yet.
             MinHodnota = 100000000
@@ -416,7 +402,7 @@ Public Class Form1
             With DataGridView1
                 For i = 0 To .Rows.Count - 2
                     DatumMieste = CDate(.Rows(i).Cells(0).Value)
-                    If DatumMieste < DateAnalyzy1 Or DatumMieste > DateAnalyzy2 Then
+                    If DatumMieste < DatumAnalyzy1 Or DatumMieste > DatumAnalyzy2 Then
                     Else
                         If MinMesiac = DatumMieste.Month Then
                             If MinHodnota > .Rows(i).Cells(1).Value Then
@@ -667,11 +653,11 @@ Public Class Form1
 
     Sub ExponencialnaFunkcia()
         On Error Resume Next
-        Dim i, j, y, RowStart, RowEnd, Sirka As Integer
+        Dim i, j, RowStart, RowEnd, Sirka As Integer
         Dim minX() As Double
         Dim hodnota() As Double
         Dim A, R, HornyInt, DolnyInt As Decimal
-        Dim fx, GW_Outflow As Decimal
+        Dim GW_Outflow As Decimal
 
         StupenRoboty = 3
         Me.Cursor = Cursors.WaitCursor
@@ -687,10 +673,10 @@ Public Class Form1
         With DataGridView2
 
             For j = RowStart To RowEnd
-            ' A zero minimum gives -Infinity and a negative one gives NaN, and either value
-            ' carries through the whole fit.
-            i = i + 1
-            minX(i) = Math.Log10(.Rows(j).Cells(0).Value)
+                ' A zero minimum gives -Infinity and a negative one gives NaN, and either value
+                ' carries through the whole fit.
+                i = i + 1
+                minX(i) = Math.Log10(.Rows(j).Cells(0).Value)
             Next j
             LinearRegression2(minX, hodnota)
 
@@ -713,33 +699,29 @@ Public Class Form1
                 i = i + 1
             Next j
 
-            With DataGridView2
+            ' This loop must run after the model loop above. It overwrites Exp_Reg for rows 0
+            ' to RowEnd with the observed minimum, so row RowEnd ends up observed and only
+            ' rows past it keep the modelled value. For 5 minimums and RowEnd = 2, rows 0-2
+            ' hold observed values, rows 3-4 hold modelled ones, and the outflow below is
+            ' their mean over 5.
+            For j = 0 To RowEnd
+                .Rows(j).Cells(2).Value = .Rows(j).Cells(0).Value
+            Next j
 
-                ' This loop must run after the model loop above. It overwrites Exp_Reg for rows 0
-                ' to RowEnd with the observed minimum, so row RowEnd ends up observed and only
-                ' rows past it keep the modelled value. For 5 minimums and RowEnd = 2, rows 0-2
-                ' hold observed values, rows 3-4 hold modelled ones, and the outflow below is
-                ' their mean over 5.
-                For j = 0 To RowEnd
-                    .Rows(j).Cells(2).Value = .Rows(j).Cells(0).Value
-                Next j
+            ' Sirka now counts the data rows, excluding the empty new row, and serves as the
+            ' divisor for the mean.
+            Sirka = .Rows.Count - 1
+            For j = 0 To .Rows.Count - 2
+                GW_Outflow = GW_Outflow + .Rows(j).Cells(2).Value
+            Next j
+            PropertyGridEx1.Item(15).Value = Math.Round(GW_Outflow / Sirka, 4)
 
-                ' Sirka now counts the data rows, excluding the empty new row, and serves as the
-                ' divisor for the mean.
-                Sirka = .Rows.Count - 1
-                For j = 0 To .Rows.Count - 2
-                    GW_Outflow = GW_Outflow + .Rows(j).Cells(2).Value
-                Next j
-                PropertyGridEx1.Item(15).Value = Math.Round(GW_Outflow / Sirka, 4)
-
-                ' Extends the linear model past RowEnd as a separate point series.
-                Chart1.Series(3).Points.Clear()
-                For j = RowEnd To .Rows.Count - 2
-                    DolnyInt = .Rows(j).Cells(1).Value
-                    If DolnyInt > 0 Then Chart1.Series(3).Points.AddXY(j + 1, DolnyInt)
-                Next j
-
-            End With
+            ' Extends the linear model past RowEnd as a separate point series.
+            Chart1.Series(3).Points.Clear()
+            For j = RowEnd To .Rows.Count - 2
+                DolnyInt = .Rows(j).Cells(1).Value
+                If DolnyInt > 0 Then Chart1.Series(3).Points.AddXY(j + 1, DolnyInt)
+            Next j
 
         End With
 
@@ -752,33 +734,26 @@ Public Class Form1
     Sub LinearRegression2(ByRef Values() As Double, ByRef ResultsCopyTo() As Double)
         ' Same fit as LinearRegression without the forecast and R². ResultsCopyTo needs an upper
         ' bound of at least 2.
-        Dim n, i, Pocet As Integer
+        Dim n, i As Integer
         Dim tempX, VarX, tempY, tempXY, tempYY As Double
-        Dim CovXY, VarY, Slope, Intercept, Predpoved, R_square As Double
-        Dim MyNew() As Double
+        Dim CovXY, VarY, Slope, Intercept As Double
 
         Me.Cursor = Cursors.WaitCursor
         n = UBound(Values)
-        ReDim MyNew(n)
-        For i = 1 To n
-            MyNew(i) = Values(i)
-        Next i
-
         For i = 1 To n
             tempX = tempX + i
-            tempY = tempY + MyNew(i)
+            tempY = tempY + Values(i)
             VarX = VarX + i * i
-            tempYY = tempYY + MyNew(i) * MyNew(i)
-            tempXY = tempXY + MyNew(i) * i
+            tempYY = tempYY + Values(i) * Values(i)
+            tempXY = tempXY + Values(i) * i
         Next i
 
-        Pocet = n
-        CovXY = tempXY - tempX * tempY / Pocet
-        VarX = VarX - tempX * tempX / Pocet
-        VarY = tempYY - tempY * tempY / Pocet
+        CovXY = tempXY - tempX * tempY / n
+        VarX = VarX - tempX * tempX / n
+        VarY = tempYY - tempY * tempY / n
 
         Slope = CovXY / VarX
-        Intercept = (tempY - Slope * tempX) / Pocet
+        Intercept = (tempY - Slope * tempX) / n
 
         ResultsCopyTo(1) = Slope
         ResultsCopyTo(2) = Intercept

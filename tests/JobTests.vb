@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Kille_3._1
 
-' One short test a job of ../shared/JOBS.md, through Form1 as the program joins it.
+' One short test for each task a user does in the program, through Form1 as the program joins it.
 Public Class JobTests
     <Fact>
     Sub Start_OpensTheMainWindowWithItsMenusAndSixteenGridItems()

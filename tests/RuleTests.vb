@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Kille_3._1
 
-' The rules, branches and error paths that the jobs rest on.
+' The rules, branches and error paths that the user's tasks rest on.
 Public Class RuleTests
     <Fact>
     Sub Questions_AnsweredNo_ChangeNothing()
